@@ -187,7 +187,7 @@ errorHandler:
         cboDays.Text = 7
     End Sub
 
-    Private Sub txtPL_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLife.KeyDown
+    Private Sub txtLife_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLife.KeyDown
         Dim thekeycode As String
         thekeycode = e.KeyValue
         ' Only the top-row digits (48-57), keypad digits (96-105), Backspace (8) and Delete (46)
