@@ -6,7 +6,7 @@ Public Class Form1
         On Error GoTo errorHandler:
             Dim myL, myQ, myLTD As Decimal
             Dim suggSS As Double
-            Dim myA, myATW, myLW, myLM, myLT As Integer
+            Dim myA, myDaysPerWeek, myHoursPerDay, myLM, myLT As Integer
             ' Blank fields become "0" so the implicit string-to-number conversions below do not
             ' fail.
             If txtLife.Text = "" Then txtLife.Text = 0
@@ -14,22 +14,22 @@ Public Class Form1
             If txtADT.Text = "" Then txtADT.Text = 0
             If txtQ.Text = "" Then txtQ.Text = 0
 
-            myLW = cboHours.Text
-            myATW = cboDays.Text
+            myHoursPerDay = cboHours.Text
+            myDaysPerWeek = cboDays.Text
             myL = txtLife.Text
             myLM = txtLife.Text
             If cboLife.Text = "Days" Then
             ' Longevity is converted to working hours. Weeks use days per week, and Months assume
             ' 4 weeks. Example: 2 Days at 8 hrs/day gives 16.
-            myL = myL * myLW
+            myL = myL * myHoursPerDay
             myLM = myLM * 24
             End If
             If cboLife.Text = "Weeks" Then
-            myL = myL * myATW * myLW
+            myL = myL * myDaysPerWeek * myHoursPerDay
             myLM = myLM * 7 * 24
             End If
             If cboLife.Text = "Months" Then
-            myL = myL * 4 * myATW * myLW
+            myL = myL * 4 * myDaysPerWeek * myHoursPerDay
             myLM = myLM * 4 * 7 * 24
             End If
             myLT = txtLead.Text
@@ -72,26 +72,26 @@ Public Class Form1
             myA = 0
             '**************Lead Time Hours*********'
             If cboLead.Text = "Hours" Then
-            Dim myLead, myLW2, myDW, myWeeks, myAtoL As Integer
+            Dim myLead, myDays, myHours, myWeeks, myAtoL As Integer
             myLead = txtLead.Text
             ' Calendar lead hours are split into whole days and leftover hours, then credited at
             ' the working schedule. Example: 50 hrs at 8 hrs/day and 5 days/week gives 2 days (16)
             ' plus 2 hrs, so 18.
-            myLW2 = Math.Floor(myLead / 24)
-            myDW = myLead - (myLW2 * 24)
-            myWeeks = Math.Floor(myLW2 / 7)
-            myAtoL = (myWeeks * myATW * myLW)
-            myLW2 = (myLW2 - (myWeeks * 7))
+            myDays = Math.Floor(myLead / 24)
+            myHours = myLead - (myDays * 24)
+            myWeeks = Math.Floor(myDays / 7)
+            myAtoL = (myWeeks * myDaysPerWeek * myHoursPerDay)
+            myDays = (myDays - (myWeeks * 7))
             ' Leftover days beyond the working days per week count as one full working week.
-            If myLW2 >= myATW Then
-                myAtoL = myAtoL + (myATW * myLW)
+            If myDays >= myDaysPerWeek Then
+                myAtoL = myAtoL + (myDaysPerWeek * myHoursPerDay)
                 Else
-                myAtoL = (myAtoL + (myLW2 * myLW))
+                myAtoL = (myAtoL + (myDays * myHoursPerDay))
                 ' A leftover partial day is capped at the daily working hours.
-                If myDW > myLW Then
-                    myAtoL = myAtoL + myLW
+                If myHours > myHoursPerDay Then
+                    myAtoL = myAtoL + myHoursPerDay
                     Else
-                    myAtoL = myAtoL + myDW
+                    myAtoL = myAtoL + myHours
                     End If
             End If
             myLTD = myAtoL
@@ -99,20 +99,20 @@ Public Class Form1
 
             '*********Lead Time Days*************'
             If cboLead.Text = "Days" Then
-            Dim myLead, myDW, myWeeks, myAtoL As Integer
+            Dim myLead, myDays, myWeeks, myAtoL As Integer
             myLead = txtLead.Text
-            myDW = myLead
+            myDays = myLead
             ' Example: 10 Days at 8 hrs/day and 5 days/week gives 1 week (40) plus 3 days (24), so
             ' 64.
-            myWeeks = Math.Floor(myDW / 7)
-            myAtoL = (myWeeks * myATW * myLW)
-            myDW = (myDW - (myWeeks * 7))
+            myWeeks = Math.Floor(myDays / 7)
+            myAtoL = (myWeeks * myDaysPerWeek * myHoursPerDay)
+            myDays = (myDays - (myWeeks * 7))
 
-            If myDW >= myATW Then
-                myAtoL = myAtoL + (myATW * myLW)
+            If myDays >= myDaysPerWeek Then
+                myAtoL = myAtoL + (myDaysPerWeek * myHoursPerDay)
             End If
-            If myDW < myATW Then
-                myAtoL = (myAtoL + (myDW * myLW))
+            If myDays < myDaysPerWeek Then
+                myAtoL = (myAtoL + (myDays * myHoursPerDay))
             End If
 
             myLTD = myAtoL
@@ -123,7 +123,7 @@ Public Class Form1
             myLTD = 0
             Dim myLead As Integer
             myLead = txtLead.Text
-            myLTD = (myLead * myATW * myLW)
+            myLTD = (myLead * myDaysPerWeek * myHoursPerDay)
             End If
 
             '**********Lead Time Months**************'
@@ -131,7 +131,7 @@ Public Class Form1
             myLTD = 0
             Dim myLead As Integer
             myLead = txtLead.Text
-            myLTD = (myLead * 4 * myATW * myLW)
+            myLTD = (myLead * 4 * myDaysPerWeek * myHoursPerDay)
         End If
 
 
@@ -140,13 +140,13 @@ Public Class Form1
         ' Downtime is counted in working hours, unlike the calendar hours used in the early exits.
         myA = txtADT.Text
         If cboADT.Text = "Days" Then
-            myA = myA * myLW
+            myA = myA * myHoursPerDay
         End If
         If cboADT.Text = "Weeks" Then
-            myA = myA * myATW * myLW
+            myA = myA * myDaysPerWeek * myHoursPerDay
         End If
         If cboADT.Text = "Months" Then
-            myA = myA * 4 * myATW * myLW
+            myA = myA * 4 * myDaysPerWeek * myHoursPerDay
         End If
 
         myLTD = myLTD - myA
